@@ -1,0 +1,55 @@
+Imports Microsoft.VisualBasic.CompilerServices
+
+Public Class FormUpdateCheck
+
+    Private Sub FormUpdateCheck_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+
+        Try
+            ' The GUID query value makes each request URL unique, so a cached page is not reused.
+            WebBrowser1.Navigate("http://www.updates.example/DriveR8Convert/current_version.html?refreshToken=" + Guid.NewGuid().ToString())
+            WebBrowser1.Refresh(WebBrowserRefreshOption.Completely)
+        Catch ex As Exception
+            WebBrowser1.DocumentText = "There was an error in accessing current program information." + ControlChars.CrLf + " " + ControlChars.CrLf + "Please try again later" + ControlChars.CrLf
+        End Try
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        Dim doc_string As String = ""
+        Dim version_constant As String = "Version = V"
+        Dim pos_version As Integer = 0
+        Dim length_version_number As Integer = Len("1.0.0.0")
+        Dim this_version As String = ""
+        Dim current_version As String = FormMain.version
+
+        TextBoxThisVersion.Text = current_version
+
+        doc_string = WebBrowser1.DocumentText
+        pos_version = InStr(doc_string, version_constant)
+
+        If pos_version = 0 Then
+            TextBoxCurrentVersion.Text = "Unknown"
+            TextBoxInfo.Text = "Sorry - Current Version Information not Available.  Please try again later!"
+        Else
+            ' Reads exactly seven characters after the marker, the width of a version like
+            ' 1.2.3.4.
+            this_version = Mid(doc_string, pos_version + Len(version_constant), 7)
+            TextBoxCurrentVersion.Text = this_version
+            Select Case StrComp(current_version, this_version, vbTextCompare)
+                Case 1 '(String1 > String2)
+                    TextBoxInfo.Text = "Your version is later than the official version.  No update available."
+                    ' An automatic check closes the dialog unless a newer version exists.
+                    If FormMain.update_check_auto Then Me.Close()
+                Case 0 '(String1 = String2)
+                    TextBoxInfo.Text = "You have the latest version so no update is required."
+                    If FormMain.update_check_auto Then Me.Close()
+                Case -1 '(String1 < String2)
+                    TextBoxInfo.Text = "Your version is NOT up to date.  V" + this_version + " is now AVAILABLE!"
+            End Select
+            ' Only reached when the marker was found; otherwise check date and auto flag stay
+            ' unchanged.
+            FormMain.update_last_checked = FormMain.today
+            FormMain.update_check_auto = False
+        End If
+    End Sub
+
+End Class
