@@ -12,6 +12,11 @@ Public Module UpdateServer
     Public Sub Main(args As String())
         Dim listener As New TcpListener(IPAddress.Loopback, CInt(args(0)))
         listener.Start()
+        Serve(listener, args(1))
+    End Sub
+
+    ' Answers the requests that come to a started listener, one at a time, for good
+    Public Sub Serve(listener As TcpListener, folder As String)
         Do
             Using client = listener.AcceptTcpClient(), stream = client.GetStream()
                 Dim reader As New StreamReader(stream, Encoding.ASCII)
@@ -19,7 +24,7 @@ Public Module UpdateServer
                 ' Headers end at the first empty line
                 Do While reader.ReadLine() <> ""
                 Loop
-                Dim file = Path.Combine(args(1), New Uri(target).AbsolutePath.TrimStart("/"c))
+                Dim file = Path.Combine(folder, New Uri(target).AbsolutePath.TrimStart("/"c))
                 Dim status = "404 Not Found"
                 Dim body As Byte() = {}
                 If IO.File.Exists(file) Then
