@@ -30,19 +30,20 @@ Public Class FormUpdateCheck
             TextBoxCurrentVersion.Text = "Unknown"
             TextBoxInfo.Text = "Sorry - Current Version Information not Available.  Please try again later!"
         Else
-            ' Reads exactly seven characters after the marker, the width of a version like
-            ' 1.2.3.4.
-            this_version = Mid(doc_string, pos_version + Len(version_constant), 7)
+            ' Reads the digits and dots after the marker, a version like 1.2.3.10.
+            this_version = System.Text.RegularExpressions.Regex.Match(Mid(doc_string, pos_version + Len(version_constant)), "^\d+(\.\d+)*").Value
             TextBoxCurrentVersion.Text = this_version
-            Select Case StrComp(current_version, this_version, vbTextCompare)
-                Case 1 '(String1 > String2)
+            Dim official_version As Version = Nothing
+            Version.TryParse(this_version, official_version)
+            Select Case New Version(current_version).CompareTo(official_version)
+                Case 1 '(this version > official version)
                     TextBoxInfo.Text = "Your version is later than the official version.  No update available."
                     ' An automatic check closes the dialog unless a newer version exists.
                     If FormMain.update_check_auto Then Me.Close()
-                Case 0 '(String1 = String2)
+                Case 0 '(this version = official version)
                     TextBoxInfo.Text = "You have the latest version so no update is required."
                     If FormMain.update_check_auto Then Me.Close()
-                Case -1 '(String1 < String2)
+                Case -1 '(this version < official version)
                     TextBoxInfo.Text = "Your version is NOT up to date.  V" + this_version + " is now AVAILABLE!"
             End Select
             ' Only reached when the marker was found; otherwise check date and auto flag stay

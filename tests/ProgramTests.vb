@@ -94,6 +94,7 @@ Public Class ProgramTests
 
     <Theory>
     <InlineData("Version = V1.0.1.0", "1.0.1.0", "Your version is NOT up to date.  V1.0.1.0 is now AVAILABLE!")>
+    <InlineData("Version = V1.0.0.10", "1.0.0.10", "Your version is NOT up to date.  V1.0.0.10 is now AVAILABLE!")>
     <InlineData("Version = V1.0.0.0", "1.0.0.0", "You have the latest version so no update is required.")>
     <InlineData("Version = V0.9.0.0", "0.9.0.0", "Your version is later than the official version.  No update available.")>
     <InlineData("Version 1.0.1.0", "Unknown", "Sorry - Current Version Information not Available.  Please try again later!")>
