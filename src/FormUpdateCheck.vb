@@ -33,6 +33,7 @@ Public Class FormUpdateCheck
             ' Reads the digits and dots after the marker, a version like 1.2.3.10.
             this_version = System.Text.RegularExpressions.Regex.Match(Mid(doc_string, pos_version + Len(version_constant)), "^\d+(\.\d+)*").Value
             TextBoxCurrentVersion.Text = this_version
+            ' A page version that does not parse stays Nothing, which ranks below this version.
             Dim official_version As Version = Nothing
             Version.TryParse(this_version, official_version)
             Select Case New Version(current_version).CompareTo(official_version)
