@@ -1,5 +1,3 @@
-Imports Microsoft.VisualBasic.CompilerServices
-
 Public Class FormUpdateCheck
 
     Private Sub FormUpdateCheck_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
@@ -17,7 +15,6 @@ Public Class FormUpdateCheck
         Dim doc_string As String = ""
         Dim version_constant As String = "Version = V"
         Dim pos_version As Integer = 0
-        Dim length_version_number As Integer = Len("1.0.0.0")
         Dim this_version As String = ""
         Dim current_version As String = FormMain.version
 
