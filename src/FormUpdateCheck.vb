@@ -15,10 +15,10 @@ Public Class FormUpdateCheck
         Dim doc_string As String = ""
         Dim version_constant As String = "Version = V"
         Dim pos_version As Integer = 0
-        Dim this_version As String = ""
-        Dim current_version As String = FormMain.version
+        Dim current_version As String = ""
+        Dim this_version As String = FormMain.version
 
-        TextBoxThisVersion.Text = current_version
+        TextBoxThisVersion.Text = this_version
 
         doc_string = WebBrowser1.DocumentText
         pos_version = InStr(doc_string, version_constant)
@@ -28,12 +28,12 @@ Public Class FormUpdateCheck
             TextBoxInfo.Text = "Sorry - Current Version Information not Available.  Please try again later!"
         Else
             ' Reads the digits and dots after the marker, a version like 1.2.3.10.
-            this_version = System.Text.RegularExpressions.Regex.Match(Mid(doc_string, pos_version + Len(version_constant)), "^\d+(\.\d+)*").Value
-            TextBoxCurrentVersion.Text = this_version
+            current_version = System.Text.RegularExpressions.Regex.Match(Mid(doc_string, pos_version + Len(version_constant)), "^\d+(\.\d+)*").Value
+            TextBoxCurrentVersion.Text = current_version
             ' A page version that does not parse stays Nothing, which ranks below this version.
             Dim official_version As Version = Nothing
-            Version.TryParse(this_version, official_version)
-            Select Case New Version(current_version).CompareTo(official_version)
+            Version.TryParse(current_version, official_version)
+            Select Case New Version(this_version).CompareTo(official_version)
                 Case 1 '(this version > official version)
                     TextBoxInfo.Text = "Your version is later than the official version.  No update available."
                     ' An automatic check closes the dialog unless a newer version exists.
@@ -42,7 +42,7 @@ Public Class FormUpdateCheck
                     TextBoxInfo.Text = "You have the latest version so no update is required."
                     If FormMain.update_check_auto Then Me.Close()
                 Case -1 '(this version < official version)
-                    TextBoxInfo.Text = "Your version is NOT up to date.  V" + this_version + " is now AVAILABLE!"
+                    TextBoxInfo.Text = "Your version is NOT up to date.  V" + current_version + " is now AVAILABLE!"
             End Select
             ' Only reached when the marker was found; otherwise check date and auto flag stay
             ' unchanged.
